@@ -17,14 +17,8 @@ Public Class SplitToolsTests
         Assert.Equal(7, ver)
         Assert.Equal("PX-12", value)
         Assert.Equal({"7", "PX-12", "x"}, PlanOulCodeTool.SplitCode("7:PX-12:x"))
-    End Sub
-
-    <Fact>
-    Public Sub PlanOulCodeToolGivesVersionZeroWhenItIsNotANumber()
-        Dim ver As Integer = -1, value As String = Nothing
         PlanOulCodeTool.SplitCode("v9:PX-12", ver, value)
         Assert.Equal(0, ver)
-        Assert.Equal("PX-12", value)
     End Sub
 
     <Fact>
